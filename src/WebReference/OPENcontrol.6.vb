@@ -1,0 +1,8 @@
+Namespace WebReference
+    
+    Partial Public Class OPENcontrol
+        Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+        
+    End Class
+    
+End Namespace

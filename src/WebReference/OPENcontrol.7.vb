@@ -1,0 +1,12 @@
+Option Strict Off
+Option Explicit On
+
+
+Namespace WebReference
+    
+    Partial Public Class OPENcontrol
+        Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+        
+    End Class
+    
+End Namespace
