@@ -943,7 +943,7 @@ Public Class ComCNOsai
     '*****************************************************************************************
     Public Overridable Function IsResetStatus(Optional ByVal nProcess As Integer = 1) As Boolean
         Dim nValVerify As Short
-        Dim pnStruct As GETINFO1DATA
+        Dim pnStruct As Cndex.GETINFO1DATA
 
         ' Read the INFO1 string.
         nValVerify = Server.GetNcInfo1_C(mSessionOpened, nProcess, pnStruct, ErrClass, ErrNum)
@@ -962,7 +962,7 @@ Public Class ComCNOsai
     '*****************************************************************************************
     ' NCInfo1: Interrogations state NC
     '*****************************************************************************************
-    Public Overridable Function NcInfo1(ByRef ncInfo As GETINFO1DATA, Optional ByVal nProcess As Integer = 1) As Boolean
+    Public Overridable Function NcInfo1(ByRef ncInfo As Cndex.GETINFO1DATA, Optional ByVal nProcess As Integer = 1) As Boolean
         Dim nValVerify As Short
         Select Case Debug
             Case False
@@ -980,7 +980,7 @@ Public Class ComCNOsai
     '*****************************************************************************************
     ' NCInfo2: Interrogations state NC
     '*****************************************************************************************
-    Public Overridable Function NcInfo2(ByRef ncInfo As GETINFO2DATA, Optional ByVal nProcess As Integer = 1) As Boolean
+    Public Overridable Function NcInfo2(ByRef ncInfo As Cndex.GETINFO2DATA, Optional ByVal nProcess As Integer = 1) As Boolean
         Dim nValVerify As Short
         Select Case Debug
             Case False
@@ -998,7 +998,7 @@ Public Class ComCNOsai
     '*****************************************************************************************
     ' NCProcessStatus: NCProcess status check
     '*****************************************************************************************
-    Public Overridable Function NcProcessStatus(ByRef ncInfo As PROCDATA, Optional ByVal nProcess As Integer = 1) As Boolean
+    Public Overridable Function NcProcessStatus(ByRef ncInfo As Cndex.PROCDATA, Optional ByVal nProcess As Integer = 1) As Boolean
         Dim nValVerify As Short
         Select Case Debug
             Case False
@@ -1021,7 +1021,7 @@ Public Class ComCNOsai
     '*****************************************************************************************
     ' GetAxesValue: Axes value reading
     '*****************************************************************************************
-    Public Overridable Function GetAxesValue(ByRef AxesData As GETINTDATA(), ByVal AsciiNameAxe As Byte,
+    Public Overridable Function GetAxesValue(ByRef AxesData As Cndex.GETINTDATA(), ByVal AsciiNameAxe As Byte,
      ByVal nTypeCoord As Integer, Optional ByVal nProcess As Integer = 1) As Boolean
         'NB: ritorna sempre i valori di CQ 
         Dim nValVerify As Short
@@ -1043,7 +1043,7 @@ Public Class ComCNOsai
     '*****************************************************************************************
     Public Overridable Function GetMachineStatus(Optional ByVal nProcess As Integer = 1) As Byte
         Dim nValVerify As Short
-        Dim pnStruct As GETINFO1DATA
+        Dim pnStruct As Cndex.GETINFO1DATA
 
         Select Case Debug
             Case False
@@ -1065,7 +1065,7 @@ Public Class ComCNOsai
     '*****************************************************************************************
     Public Overridable Function GetModeSelected(Optional ByVal nProcess As Integer = 1) As Byte
         Dim nValVerify As Short
-        Dim pnStruct As GETINFO1DATA
+        Dim pnStruct As Cndex.GETINFO1DATA
         Select Case Debug
             Case False
                 nValVerify = Server.GetNcInfo1_C(mSessionOpened, nProcess, pnStruct, ErrClass, ErrNum)
@@ -1264,7 +1264,7 @@ Public Class ComCNOsai
                 ' OverflowException before the NC is called.
                 Dim RecOffset As Short = nRecord
                 Dim nRetVal As Short
-                Dim OffsetTRec As OFFSET_TABLE
+                Dim OffsetTRec As Cndex.OFFSET_TABLE
                 nRetVal = Server.GetOffsetTabRecord_C(mSessionOpened, RecOffset, _
                          OffsetTRec, ErrClass, ErrNum)
                 If nRetVal = False Then
@@ -1289,7 +1289,7 @@ Public Class ComCNOsai
             Case False
                 Dim RecOffset As Short = nRecord
                 Dim nRetVal As Short
-                Dim OffsetTRec As OFFSET_TABLE
+                Dim OffsetTRec As Cndex.OFFSET_TABLE
                 nRetVal = Server.GetOffsetTabRecord_C(mSessionOpened, RecOffset, _
                      OffsetTRec, ErrClass, ErrNum)
                 If nRetVal = False Then
@@ -1310,7 +1310,7 @@ Public Class ComCNOsai
             Case False
                 Dim RecOffset As Short = nRecord
                 Dim nRetVal As Short
-                Dim OffsetTRec As OFFSET_TABLE
+                Dim OffsetTRec As Cndex.OFFSET_TABLE
                 nRetVal = Server.GetOffsetTabRecord_C(mSessionOpened, RecOffset, OffsetTRec, ErrClass, ErrNum)
                 If nRetVal = False Then
                     ErrMsg = Message.msg(CType(120, errori)) & vbCrLf & "Class: " & _
