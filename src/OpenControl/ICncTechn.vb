@@ -502,7 +502,8 @@ End Class
  System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
 Public Class BootPhaseEnquiryRequest
     
-    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="urn:OPENcontrol", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="urn:OPENcontrol", Order:=0),  _
+     System.Xml.Serialization.XmlElementAttribute([Namespace]:="urn:OPENcontrol")>  _
     Public BootPhaseEnquiry As BootPhaseEnquiry
     
     ''' <summary>
@@ -533,7 +534,7 @@ Public Class BootPhaseEnquiryResponse
     ''' message contract and for XmlSerializer, and the two names must stay equal.
     ''' </summary>
     <System.ServiceModel.MessageBodyMemberAttribute(Name:="BootPhaseEnquiry-R", [Namespace]:="urn:OPENcontrol", Order:=0),  _
-     System.Xml.Serialization.XmlElementAttribute("BootPhaseEnquiry-R")>  _
+     System.Xml.Serialization.XmlElementAttribute("BootPhaseEnquiry-R", [Namespace]:="urn:OPENcontrol")>  _
     Public BootPhaseEnquiryR As BootPhaseEnquiryR
     
     Public Sub New()
@@ -640,7 +641,8 @@ Public Class BootRebootRequest
     ''' The element takes the field name because no Name is given; renaming the field changes the
     ''' request on the wire.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="urn:OPENcontrol", Order:=0)>  _
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="urn:OPENcontrol", Order:=0),  _
+     System.Xml.Serialization.XmlElementAttribute([Namespace]:="urn:OPENcontrol")>  _
     Public BootReboot As BootReboot
     
     Public Sub New()
@@ -664,7 +666,7 @@ Public Class BootRebootResponse
     ''' read.
     ''' </summary>
     <System.ServiceModel.MessageBodyMemberAttribute(Name:="BootReboot-R", [Namespace]:="urn:OPENcontrol", Order:=0),  _
-     System.Xml.Serialization.XmlElementAttribute("BootReboot-R")>  _
+     System.Xml.Serialization.XmlElementAttribute("BootReboot-R", [Namespace]:="urn:OPENcontrol")>  _
     Public BootRebootR As BootRebootR
     
     Public Sub New()
