@@ -486,6 +486,409 @@ Namespace WebReference
             Me.InvokeAsync("AxesRef", New Object() {ProcNum, NumAx, AxisName}, Me.AxesRefOperationCompleted, userState)
         End Sub
         
+        Private Sub OnAxesRefOperationCompleted(ByVal arg As Object)
+            If (Not (Me.AxesRefCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent AxesRefCompleted(Me, New AxesRefCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="DncInit-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function DncInit(ByVal ProcNum As UShort, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal PathName As String, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("DncInit", New Object() {ProcNum, PathName})
+            ErrClass = CType(results(1),UInteger)
+            ErrNum = CType(results(2),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub DncInitAsync(ByVal ProcNum As UShort, ByVal PathName As String)
+            Me.DncInitAsync(ProcNum, PathName, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub DncInitAsync(ByVal ProcNum As UShort, ByVal PathName As String, ByVal userState As Object)
+            If (Me.DncInitOperationCompleted Is Nothing) Then
+                Me.DncInitOperationCompleted = AddressOf Me.OnDncInitOperationCompleted
+            End If
+            Me.InvokeAsync("DncInit", New Object() {ProcNum, PathName}, Me.DncInitOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnDncInitOperationCompleted(ByVal arg As Object)
+            If (Not (Me.DncInitCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent DncInitCompleted(Me, New DncInitCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="DncData-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function DncData(ByVal ProcNum As UShort, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal Data As String, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("DncData", New Object() {ProcNum, Data})
+            ErrClass = CType(results(1),UInteger)
+            ErrNum = CType(results(2),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub DncDataAsync(ByVal ProcNum As UShort, ByVal Data As String)
+            Me.DncDataAsync(ProcNum, Data, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub DncDataAsync(ByVal ProcNum As UShort, ByVal Data As String, ByVal userState As Object)
+            If (Me.DncDataOperationCompleted Is Nothing) Then
+                Me.DncDataOperationCompleted = AddressOf Me.OnDncDataOperationCompleted
+            End If
+            Me.InvokeAsync("DncData", New Object() {ProcNum, Data}, Me.DncDataOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnDncDataOperationCompleted(ByVal arg As Object)
+            If (Not (Me.DncDataCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent DncDataCompleted(Me, New DncDataCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="DncEof-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function DncEof(ByVal ProcNum As UShort, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("DncEof", New Object() {ProcNum})
+            ErrClass = CType(results(1),UInteger)
+            ErrNum = CType(results(2),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub DncEofAsync(ByVal ProcNum As UShort)
+            Me.DncEofAsync(ProcNum, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub DncEofAsync(ByVal ProcNum As UShort, ByVal userState As Object)
+            If (Me.DncEofOperationCompleted Is Nothing) Then
+                Me.DncEofOperationCompleted = AddressOf Me.OnDncEofOperationCompleted
+            End If
+            Me.InvokeAsync("DncEof", New Object() {ProcNum}, Me.DncEofOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnDncEofOperationCompleted(ByVal arg As Object)
+            If (Not (Me.DncEofCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent DncEofCompleted(Me, New DncEofCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="DncStop-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function DncStop(ByVal ProcNum As UShort, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("DncStop", New Object() {ProcNum})
+            ErrClass = CType(results(1),UInteger)
+            ErrNum = CType(results(2),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub DncStopAsync(ByVal ProcNum As UShort)
+            Me.DncStopAsync(ProcNum, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub DncStopAsync(ByVal ProcNum As UShort, ByVal userState As Object)
+            If (Me.DncStopOperationCompleted Is Nothing) Then
+                Me.DncStopOperationCompleted = AddressOf Me.OnDncStopOperationCompleted
+            End If
+            Me.InvokeAsync("DncStop", New Object() {ProcNum}, Me.DncStopOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnDncStopOperationCompleted(ByVal arg As Object)
+            If (Not (Me.DncStopCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent DncStopCompleted(Me, New DncStopCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="GetAxesInfo3-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetAxesInfo3(ByVal AxisId As UShort, ByRef AxesNum As UShort, <System.Xml.Serialization.XmlArrayAttribute(IsNullable:=true), System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false)> ByRef AxOwnerList() As UShort, <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", IsNullable:=true)> ByRef AxNameList() As Byte, <System.Xml.Serialization.XmlArrayAttribute(IsNullable:=true), System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false)> ByRef AxType() As UShort, <System.Xml.Serialization.XmlArrayAttribute(IsNullable:=true), System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false)> ByRef AxInterface() As UShort, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("GetAxesInfo3", New Object() {AxisId, AxesNum})
+            AxesNum = CType(results(1),UShort)
+            AxOwnerList = CType(results(2),UShort())
+            AxNameList = CType(results(3),Byte())
+            AxType = CType(results(4),UShort())
+            AxInterface = CType(results(5),UShort())
+            ErrClass = CType(results(6),UInteger)
+            ErrNum = CType(results(7),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetAxesInfo3Async(ByVal AxisId As UShort, ByVal AxesNum As UShort)
+            Me.GetAxesInfo3Async(AxisId, AxesNum, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetAxesInfo3Async(ByVal AxisId As UShort, ByVal AxesNum As UShort, ByVal userState As Object)
+            If (Me.GetAxesInfo3OperationCompleted Is Nothing) Then
+                Me.GetAxesInfo3OperationCompleted = AddressOf Me.OnGetAxesInfo3OperationCompleted
+            End If
+            Me.InvokeAsync("GetAxesInfo3", New Object() {AxisId, AxesNum}, Me.GetAxesInfo3OperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetAxesInfo3OperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetAxesInfo3CompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetAxesInfo3Completed(Me, New GetAxesInfo3CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="GetCodeNumber-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetCodeNumber(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByRef CodeNumber As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByRef SwVersion As String, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("GetCodeNumber", New Object() {})
+            CodeNumber = CType(results(1),String)
+            SwVersion = CType(results(2),String)
+            ErrClass = CType(results(3),UInteger)
+            ErrNum = CType(results(4),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetCodeNumberAsync()
+            Me.GetCodeNumberAsync(Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetCodeNumberAsync(ByVal userState As Object)
+            If (Me.GetCodeNumberOperationCompleted Is Nothing) Then
+                Me.GetCodeNumberOperationCompleted = AddressOf Me.OnGetCodeNumberOperationCompleted
+            End If
+            Me.InvokeAsync("GetCodeNumber", New Object() {}, Me.GetCodeNumberOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetCodeNumberOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetCodeNumberCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetCodeNumberCompleted(Me, New GetCodeNumberCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="GetOptions-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetOptions(<System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", IsNullable:=true)> ByRef [Option]() As Byte, <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", IsNullable:=true)> ByRef SecurLevel() As Byte, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByRef SwVersion As String, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("GetOptions", New Object() {})
+            [Option] = CType(results(1),Byte())
+            SecurLevel = CType(results(2),Byte())
+            SwVersion = CType(results(3),String)
+            ErrClass = CType(results(4),UInteger)
+            ErrNum = CType(results(5),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetOptionsAsync()
+            Me.GetOptionsAsync(Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetOptionsAsync(ByVal userState As Object)
+            If (Me.GetOptionsOperationCompleted Is Nothing) Then
+                Me.GetOptionsOperationCompleted = AddressOf Me.OnGetOptionsOperationCompleted
+            End If
+            Me.InvokeAsync("GetOptions", New Object() {}, Me.GetOptionsOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetOptionsOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetOptionsCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetOptionsCompleted(Me, New GetOptionsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="GetDateTime-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetDateTime(ByRef Year As UShort, ByRef Month As UShort, ByRef Day As UShort, ByRef Hour As UShort, ByRef Minute As UShort, ByRef Second As UShort, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("GetDateTime", New Object() {})
+            Year = CType(results(1),UShort)
+            Month = CType(results(2),UShort)
+            Day = CType(results(3),UShort)
+            Hour = CType(results(4),UShort)
+            Minute = CType(results(5),UShort)
+            Second = CType(results(6),UShort)
+            ErrClass = CType(results(7),UInteger)
+            ErrNum = CType(results(8),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetDateTimeAsync()
+            Me.GetDateTimeAsync(Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetDateTimeAsync(ByVal userState As Object)
+            If (Me.GetDateTimeOperationCompleted Is Nothing) Then
+                Me.GetDateTimeOperationCompleted = AddressOf Me.OnGetDateTimeOperationCompleted
+            End If
+            Me.InvokeAsync("GetDateTime", New Object() {}, Me.GetDateTimeOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetDateTimeOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetDateTimeCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetDateTimeCompleted(Me, New GetDateTimeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="SetDateTime-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetDateTime(ByVal Year As UShort, ByVal Month As UShort, ByVal Day As UShort, ByVal Hour As UShort, ByVal Minute As UShort, ByVal Second As UShort, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("SetDateTime", New Object() {Year, Month, Day, Hour, Minute, Second})
+            ErrClass = CType(results(1),UInteger)
+            ErrNum = CType(results(2),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub SetDateTimeAsync(ByVal Year As UShort, ByVal Month As UShort, ByVal Day As UShort, ByVal Hour As UShort, ByVal Minute As UShort, ByVal Second As UShort)
+            Me.SetDateTimeAsync(Year, Month, Day, Hour, Minute, Second, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub SetDateTimeAsync(ByVal Year As UShort, ByVal Month As UShort, ByVal Day As UShort, ByVal Hour As UShort, ByVal Minute As UShort, ByVal Second As UShort, ByVal userState As Object)
+            If (Me.SetDateTimeOperationCompleted Is Nothing) Then
+                Me.SetDateTimeOperationCompleted = AddressOf Me.OnSetDateTimeOperationCompleted
+            End If
+            Me.InvokeAsync("SetDateTime", New Object() {Year, Month, Day, Hour, Minute, Second}, Me.SetDateTimeOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetDateTimeOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SetDateTimeCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SetDateTimeCompleted(Me, New SetDateTimeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="GetSerialNumber-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetSerialNumber(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByRef SerialNumber As String, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("GetSerialNumber", New Object() {})
+            SerialNumber = CType(results(1),String)
+            ErrClass = CType(results(2),UInteger)
+            ErrNum = CType(results(3),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetSerialNumberAsync()
+            Me.GetSerialNumberAsync(Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetSerialNumberAsync(ByVal userState As Object)
+            If (Me.GetSerialNumberOperationCompleted Is Nothing) Then
+                Me.GetSerialNumberOperationCompleted = AddressOf Me.OnGetSerialNumberOperationCompleted
+            End If
+            Me.InvokeAsync("GetSerialNumber", New Object() {}, Me.GetSerialNumberOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetSerialNumberOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetSerialNumberCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetSerialNumberCompleted(Me, New GetSerialNumberCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="PutFile-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function PutFile(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal Data As String, ByVal Size As UInteger, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal PathName As String, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("PutFile", New Object() {Data, Size, PathName})
+            ErrClass = CType(results(1),UInteger)
+            ErrNum = CType(results(2),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub PutFileAsync(ByVal Data As String, ByVal Size As UInteger, ByVal PathName As String)
+            Me.PutFileAsync(Data, Size, PathName, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub PutFileAsync(ByVal Data As String, ByVal Size As UInteger, ByVal PathName As String, ByVal userState As Object)
+            If (Me.PutFileOperationCompleted Is Nothing) Then
+                Me.PutFileOperationCompleted = AddressOf Me.OnPutFileOperationCompleted
+            End If
+            Me.InvokeAsync("PutFile", New Object() {Data, Size, PathName}, Me.PutFileOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnPutFileOperationCompleted(ByVal arg As Object)
+            If (Not (Me.PutFileCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent PutFileCompleted(Me, New PutFileCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="GetFile-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetFile(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal PathName As String, ByRef Size As UInteger, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByRef Data As String, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("GetFile", New Object() {PathName, Size})
+            Size = CType(results(1),UInteger)
+            Data = CType(results(2),String)
+            ErrClass = CType(results(3),UInteger)
+            ErrNum = CType(results(4),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetFileAsync(ByVal PathName As String, ByVal Size As UInteger)
+            Me.GetFileAsync(PathName, Size, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetFileAsync(ByVal PathName As String, ByVal Size As UInteger, ByVal userState As Object)
+            If (Me.GetFileOperationCompleted Is Nothing) Then
+                Me.GetFileOperationCompleted = AddressOf Me.OnGetFileOperationCompleted
+            End If
+            Me.InvokeAsync("GetFile", New Object() {PathName, Size}, Me.GetFileOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetFileOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetFileCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetFileCompleted(Me, New GetFileCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn:OPENcontrol", ResponseElementName:="PutBinaryFile-R", ResponseNamespace:="urn:OPENcontrol", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function PutBinaryFile(<System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", IsNullable:=true)> ByVal Data As Byte(), <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal PathName As String, ByRef ErrClass As UInteger, ByRef ErrNum As UInteger) As <System.Xml.Serialization.XmlElementAttribute("retval")> UShort
+            Dim results() As Object = Me.Invoke("PutBinaryFile", New Object() {Data, PathName})
+            ErrClass = CType(results(1),UInteger)
+            ErrNum = CType(results(2),UInteger)
+            Return CType(results(0),UShort)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub PutBinaryFileAsync(ByVal Data As Byte(), ByVal PathName As String)
+            Me.PutBinaryFileAsync(Data, PathName, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub PutBinaryFileAsync(ByVal Data As Byte(), ByVal PathName As String, ByVal userState As Object)
+            If (Me.PutBinaryFileOperationCompleted Is Nothing) Then
+                Me.PutBinaryFileOperationCompleted = AddressOf Me.OnPutBinaryFileOperationCompleted
+            End If
+            Me.InvokeAsync("PutBinaryFile", New Object() {Data, PathName}, Me.PutBinaryFileOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnPutBinaryFileOperationCompleted(ByVal arg As Object)
+            If (Not (Me.PutBinaryFileCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent PutBinaryFileCompleted(Me, New PutBinaryFileCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
     End Class
     
 End Namespace
