@@ -54,7 +54,6 @@ Namespace CndexLinkDotNet
 
         Private Shared ReadOnly Lock As New Object
         Private Shared ReadOnly Sessions As New Dictionary(Of Short, String)
-        Private Shared ReadOnly NcNames As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
         Private Shared NextSession As Short = 1
         Private Shared ReadOnly Words As New Dictionary(Of String, Short)
         Private Shared ReadOnly Doubles As New Dictionary(Of String, Double)
@@ -106,7 +105,6 @@ Namespace CndexLinkDotNet
                 session = NextSession
                 NextSession += 1S
                 Sessions(session) = name
-                NcNames.Add(name)
                 Return Ok(ErrClass, ErrNum)
             End SyncLock
         End Function
@@ -302,27 +300,27 @@ Namespace CndexLinkDotNet
         End Function
 
         ''' <summary>
-        ''' Copies a file between a folder of this machine and the controller's program store: the
-        ''' drive named like a controller that a session was opened on is the store. Returns the
-        ''' bytes copied.
+        ''' Copies a file between two logical drives: a folder of this machine, or the controller's
+        ''' program store, which is what a drive that is no folder here (the controller's name)
+        ''' stands for. No session is needed. Returns the bytes copied.
         ''' </summary>
         Public Function LogFSTransferFileW_C(ByVal srcDrive As String, ByVal srcFile As String, ByVal dstDrive As String, ByVal dstFile As String, ByRef ErrClass As Integer, ByRef ErrNum As Integer) As Integer
             SyncLock Lock
                 Dim data As Byte() = Nothing
-                If NcNames.Contains(srcDrive) Then
-                    If Not Store.TryGetValue(srcFile, data) Then Return Fail(LOGFS_CLASS, FILE_NOT_FOUND, ErrClass, ErrNum)
-                Else
-                    Try
+                Try
+                    If Directory.Exists(srcDrive) Then
                         data = File.ReadAllBytes(Path.Combine(srcDrive, srcFile))
-                    Catch ex As IOException
+                    ElseIf Not Store.TryGetValue(srcFile, data) Then
                         Return Fail(LOGFS_CLASS, FILE_NOT_FOUND, ErrClass, ErrNum)
-                    End Try
-                End If
-                If NcNames.Contains(dstDrive) Then
-                    Store(dstFile) = data
-                Else
-                    File.WriteAllBytes(Path.Combine(dstDrive, dstFile), data)
-                End If
+                    End If
+                    If Directory.Exists(dstDrive) Then
+                        File.WriteAllBytes(Path.Combine(dstDrive, dstFile), data)
+                    Else
+                        Store(dstFile) = data
+                    End If
+                Catch ex As IOException
+                    Return Fail(LOGFS_CLASS, FILE_NOT_FOUND, ErrClass, ErrNum)
+                End Try
                 Ok(ErrClass, ErrNum)
                 Return data.Length
             End SyncLock
