@@ -68,10 +68,12 @@ Public Class Open_Series
 
 
     Public Overrides Function CloseSession() As Boolean
+        Connected = False
         Try
             ' Close errors are ignored, so a faulted or already closed channel does not throw
             ' here.
             OsaiServer.Close()
+            Return True
         Catch ex As Exception
         End Try
     End Function

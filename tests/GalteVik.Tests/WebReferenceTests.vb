@@ -2,19 +2,30 @@ Imports GalteVik
 Imports OpenControlStandIn
 
 ''' <summary>
-''' The ASMX proxy against the OPENcontrol stand-in, at the URL My.Settings gives.
+''' The ASMX proxy against the OPENcontrol stand-in, at the URL My.Settings gives. Under Mono the
+''' first ASMX proxy of a process swaps its configuration for the web one, after which WCF finds no
+''' client endpoint: the proxy runs in an AppDomain of its own.
 ''' </summary>
 Public Class WebReferenceTests
-    Implements IDisposable
-
-    Private ReadOnly service As New OpenControlService("http://localhost:8080/")
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        service.Stop()
-    End Sub
-
     <Fact>
     Public Sub SyncAndAsyncCallsReachTheService()
+        Dim service As New OpenControlService("http://localhost:8080/")
+        Dim setup As New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory,
+                                              .ConfigurationFile = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
+        Dim domain As AppDomain = AppDomain.CreateDomain("asmx", Nothing, setup)
+        Try
+            CType(domain.CreateInstanceAndUnwrap(GetType(ProxyCalls).Assembly.FullName, GetType(ProxyCalls).FullName), ProxyCalls).Run()
+        Finally
+            AppDomain.Unload(domain)
+            service.Stop()
+        End Try
+    End Sub
+End Class
+
+Public Class ProxyCalls
+    Inherits MarshalByRefObject
+
+    Public Sub Run()
         Dim proxy As New WebReference.OPENcontrol()
         Assert.Equal("http://localhost:8080/", proxy.Url)
         Dim ec, en As UInteger
