@@ -124,27 +124,29 @@ Namespace CndexLinkDotNet
             End SyncLock
         End Function
 
-        Public Function ReadVarWord_C(ByVal session As Short, ByVal code As Short, ByVal proc As Short, ByVal index As Integer, ByVal num As Short, ByVal values() As Short, ByRef ErrClass As Integer, ByRef ErrNum As Integer) As Short
+        ' Moves num values between an array and one kind of variable, from index on.
+        Private Shared Function Move(Of T)(ByVal store As Dictionary(Of String, T), ByVal toStore As Boolean, ByVal session As Short, ByVal code As Short, ByVal proc As Short, ByVal index As Integer, ByVal num As Short, ByVal values() As T, ByRef ErrClass As Integer, ByRef ErrNum As Integer) As Short
             SyncLock Lock
                 If Not Open(session) Then Return Fail(SESSION_CLASS, SESSION_CLOSED, ErrClass, ErrNum)
                 If values Is Nothing OrElse num < 1 OrElse num > values.Length Then Return Fail(INTERFACE_CLASS, INVALID_PARAMETER, ErrClass, ErrNum)
                 For i As Integer = 0 To num - 1
-                    values(i) = 0
-                    Words.TryGetValue(Key(code, proc, index + i), values(i))
+                    If toStore Then
+                        store(Key(code, proc, index + i)) = values(i)
+                    Else
+                        values(i) = Nothing
+                        store.TryGetValue(Key(code, proc, index + i), values(i))
+                    End If
                 Next
                 Return Ok(ErrClass, ErrNum)
             End SyncLock
         End Function
 
+        Public Function ReadVarWord_C(ByVal session As Short, ByVal code As Short, ByVal proc As Short, ByVal index As Integer, ByVal num As Short, ByVal values() As Short, ByRef ErrClass As Integer, ByRef ErrNum As Integer) As Short
+            Return Move(Words, False, session, code, proc, index, num, values, ErrClass, ErrNum)
+        End Function
+
         Public Function WriteVarWord_C(ByVal session As Short, ByVal code As Short, ByVal proc As Short, ByVal index As Integer, ByVal num As Short, ByVal values() As Short, ByRef ErrClass As Integer, ByRef ErrNum As Integer) As Short
-            SyncLock Lock
-                If Not Open(session) Then Return Fail(SESSION_CLASS, SESSION_CLOSED, ErrClass, ErrNum)
-                If values Is Nothing OrElse num < 1 OrElse num > values.Length Then Return Fail(INTERFACE_CLASS, INVALID_PARAMETER, ErrClass, ErrNum)
-                For i As Integer = 0 To num - 1
-                    Words(Key(code, proc, index + i)) = values(i)
-                Next
-                Return Ok(ErrClass, ErrNum)
-            End SyncLock
+            Return Move(Words, True, session, code, proc, index, num, values, ErrClass, ErrNum)
         End Function
 
         ' Sets (value nonzero) or clears bit 'bit' of one word.
@@ -163,26 +165,11 @@ Namespace CndexLinkDotNet
         End Function
 
         Public Function ReadVarDouble_C(ByVal session As Short, ByVal code As Short, ByVal proc As Short, ByVal index As Integer, ByVal num As Short, ByVal values() As Double, ByRef ErrClass As Integer, ByRef ErrNum As Integer) As Short
-            SyncLock Lock
-                If Not Open(session) Then Return Fail(SESSION_CLASS, SESSION_CLOSED, ErrClass, ErrNum)
-                If values Is Nothing OrElse num < 1 OrElse num > values.Length Then Return Fail(INTERFACE_CLASS, INVALID_PARAMETER, ErrClass, ErrNum)
-                For i As Integer = 0 To num - 1
-                    values(i) = 0
-                    Doubles.TryGetValue(Key(code, proc, index + i), values(i))
-                Next
-                Return Ok(ErrClass, ErrNum)
-            End SyncLock
+            Return Move(Doubles, False, session, code, proc, index, num, values, ErrClass, ErrNum)
         End Function
 
         Public Function WriteVarDouble_C(ByVal session As Short, ByVal code As Short, ByVal proc As Short, ByVal index As Integer, ByVal num As Short, ByVal values() As Double, ByRef ErrClass As Integer, ByRef ErrNum As Integer) As Short
-            SyncLock Lock
-                If Not Open(session) Then Return Fail(SESSION_CLASS, SESSION_CLOSED, ErrClass, ErrNum)
-                If values Is Nothing OrElse num < 1 OrElse num > values.Length Then Return Fail(INTERFACE_CLASS, INVALID_PARAMETER, ErrClass, ErrNum)
-                For i As Integer = 0 To num - 1
-                    Doubles(Key(code, proc, index + i)) = values(i)
-                Next
-                Return Ok(ErrClass, ErrNum)
-            End SyncLock
+            Return Move(Doubles, True, session, code, proc, index, num, values, ErrClass, ErrNum)
         End Function
 
         Public Function ReadVarText_C(ByVal session As Short, ByVal code As Short, ByVal proc As Short, ByVal index As Integer, ByVal numChars As Integer, ByRef text As String, ByRef ErrClass As Integer, ByRef ErrNum As Integer) As Short

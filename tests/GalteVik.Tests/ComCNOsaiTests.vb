@@ -8,13 +8,6 @@ Public Class ComCNOsaiTests
         Return nc
     End Function
 
-    Private Function Var(ByVal address As Integer, Optional ByVal bit As Integer = 0) As ComCNOsai.stVAR
-        Dim v As ComCNOsai.stVAR
-        v.nAddress = address
-        v.nBit = bit
-        Return v
-    End Function
-
     <Fact>
     Public Sub SessionOpensRunsAndCloses()
         Dim nc = Opened()
