@@ -330,7 +330,7 @@ Module CndexLinkUserVB6
         ' jog increment 
         Dim num_ax_sel As Byte
         ' number of axis to be moved 
-        <VBFixedArray(9)> Dim ax_sel() As Byte
+        <VBFixedArray(9), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=10)> Dim ax_sel() As Byte
         '    numerical array obtained from
         '                GETINTDATA structu
         '    
@@ -379,7 +379,7 @@ Module CndexLinkUserVB6
         Dim last_nc_error As Short
         ' last error of the machine tool 
         ' user
-        <VBFixedArray(22)> Dim free() As Byte
+        <VBFixedArray(22), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=23)> Dim free() As Byte
         '   free user bytes 
 
         Public Sub Initialize()
@@ -410,7 +410,7 @@ Module CndexLinkUserVB6
         '   programmed offset 
         Dim M_Status As Short
         ' word that stores M0-M11 statu 
-        <VBFixedArray(15)> Dim M_Value() As Short
+        <VBFixedArray(15), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=16)> Dim M_Value() As Short
         '' word storing M00-M09 values 
         Dim Ax1Name As Byte
         '    'name axis 1
