@@ -341,8 +341,8 @@ Public Class ComCNOSAIVB6
 
             nRes = CndexLinkUserVB6.GetProcessStatus_C(SessionOpened, nProcess, [Catch], ErrClass, ErrNum)
 
-            ' nRes > False means nRes > 0, so only a positive result counts as success here.
-            If nRes > False Then
+            ' A zero result (= False) means failure; any nonzero result is success.
+            If nRes <> False Then
                 ' Convert.ToByte throws OverflowException if status is outside 0 to 255.
                 Return System.Convert.ToByte([Catch].status)
             Else
@@ -369,7 +369,7 @@ Public Class ComCNOSAIVB6
 
             nRes = CndexLinkUserVB6.GetProcessStatus_C(SessionOpened, nProcess, [Catch], ErrClass, ErrNum)
 
-            If nRes > False Then
+            If nRes <> False Then
                 Return System.Convert.ToByte([Catch].Mode)
             Else
                 ErrMsg = "Error on reading Machine Mode" & vbCrLf & what_happened()
@@ -393,7 +393,7 @@ Public Class ComCNOSAIVB6
         If Debug = False Then
 
             nRes = CndexLinkUserVB6.GetProcessStatus_C(SessionOpened, nProcess, [Catch], ErrClass, ErrNum)
-            If nRes > False Then
+            If nRes <> False Then
 
                 'recupero parametri che mi servono
                 ncInfo.mode_select = System.Convert.ToByte([Catch].Mode)
