@@ -818,8 +818,8 @@ Public Class ComCNOsai
             Case False
                 varWord(0) = 0
                 NumVarToRead = 1
-                ' varWord is a Short. Assigning it to the UShort result raises OverflowException
-                ' when the word is negative, meaning bit 15 is set.
+                ' varWord is a Short. Its 16 bits are kept as they are for the UShort result, so a
+                ' word with bit 15 set comes back above 32767.
                 nValVerify = Server.ReadVarWord_C(mSessionOpened, No_callname_err, nProcess, szVar.nAddress, _
                       NumVarToRead, varWord, ErrClass, ErrNum)
                 If nValVerify = False Then
@@ -828,7 +828,7 @@ Public Class ComCNOsai
                     ' possible word value.
                     ReadVarMW = 9999
                 Else
-                    ReadVarMW = varWord(0)
+                    ReadVarMW = CUShort(varWord(0) And &HFFFF)
                 End If
             Case True
                 ReadVarMW = 1

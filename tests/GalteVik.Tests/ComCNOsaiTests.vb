@@ -56,6 +56,8 @@ Public Class ComCNOsaiTests
         Assert.NotEqual(0S, server.WriteVarWord_C(nc.SessionOpened, 20, 1, 40, 3, New Short() {11, 22, 33}, ec, en))
         Assert.NotEqual(0S, server.WriteVarDouble_C(nc.SessionOpened, 47, 1, 6, 1, New Double() {0.75}, ec, en))
         Assert.Equal(22US, nc.ReadVarMW(Var(41)))
+        Assert.NotEqual(0S, server.WriteVarWord_C(nc.SessionOpened, 20, 1, 43, 1, New Short() {-2}, ec, en))
+        Assert.Equal(&HFFFEUS, nc.ReadVarMW(Var(43)))
         Dim words(2) As Short
         Assert.True(nc.ReadMultipleVarMW(40, words, 3))
         Assert.Equal(New Short() {11, 22, 33}, words)
