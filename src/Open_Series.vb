@@ -42,9 +42,9 @@ Public Class Open_Series
             Catch ex As Exception
 
             End Try
-            ' Only a boot phase of 4 counts as connected. Any other phase leaves Connected False,
+            ' Only SYSTEM_UP_PHASE (4) counts as connected. Any other phase leaves Connected False,
             ' so callers should treat False as "not ready" as well as "unreachable".
-            If PhaseCN = 4 Then
+            If PhaseCN = SYSTEM_UP_PHASE Then
                 Connected = True
             Else
             End If
@@ -521,8 +521,8 @@ Public Class Open_Series
     Public Overrides Function SetAutoMode(Optional nProcess As Integer = 1) As Boolean
         Dim SetProcModeR As OpenControl.SetProcessModeR = New OpenControl.SetProcessModeR()
         Dim SetProcMode As OpenControl.SetProcessMode = New OpenControl.SetProcessMode()
-        ' Mode 2 is sent for the given process, and the controller's retval is returned.
-        SetProcMode.Mode = 2
+        ' AUTO (2) is sent for the given process, and the controller's retval is returned.
+        SetProcMode.Mode = AUTO
         SetProcMode.ProcNum = nProcess
         SetProcModeR = OsaiServer.SetProcessMode(SetProcMode)
         If SetProcModeR.retval > 0 Then
