@@ -706,8 +706,8 @@ Public Class Open_Series
         pprReadShort = OsaiServer.GetNcInfo1(rReadShort)
         If pprReadShort.retval > 0 Then
 
-            ' Returns progrtool from GetInfo, with 0.0 when the query fails.
-            Return pprReadShort.GetInfo.progrtool
+            ' Returns actualtool from GetInfo, with 0.0 when the query fails.
+            Return pprReadShort.GetInfo.actualtool
         Else
             Return 0.0
         End If

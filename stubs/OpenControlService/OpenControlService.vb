@@ -26,8 +26,8 @@ Namespace OpenControlStandIn
         Private ReadOnly files As New Dictionary(Of String, String)
         Private ReadOnly processes As New Dictionary(Of Integer, ProcessData)
 
-        ''' <summary>What GetNcInfo1 reports of one process; only SetProcessMode and the program
-        ''' selection change it. Overrides are scaled by 100 (10000 is 100%).</summary>
+        ''' <summary>What GetNcInfo1 reports of one process; only SetProcessMode, the program
+        ''' selection and SetTools change it. Overrides are scaled by 100 (10000 is 100%).</summary>
         Private Class ProcessData
             Public Mode As Byte
             Public Status As Byte = 1
@@ -48,6 +48,15 @@ Namespace OpenControlStandIn
 
         Public Sub [Stop]()
             listener.Close()
+        End Sub
+
+        ''' <summary>The machine's side: tool <paramref name="programmed"/> is programmed in process
+        ''' <paramref name="procNum"/> while tool <paramref name="mounted"/> is in the spindle.</summary>
+        Public Sub SetTools(ByVal procNum As Integer, ByVal mounted As Double, ByVal programmed As Double)
+            SyncLock lock
+                Proc(procNum).ActualTool = mounted
+                Proc(procNum).ProgrTool = programmed
+            End SyncLock
         End Sub
 
         Private Sub Serve()

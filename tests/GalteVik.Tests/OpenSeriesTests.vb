@@ -99,6 +99,8 @@ Public Class OpenSeriesTests
         Assert.Equal(100US, nc.GetSpeedOverride(3))
         Assert.Equal(100US, nc.GetRapidOverride(3))
         Assert.Equal(0.0, nc.GetActualTool(3))
+        service.SetTools(3, 4.0, 7.0)
+        Assert.Equal(4.0, nc.GetActualTool(3))
         Assert.Equal(0US, nc.GetActualCorr(3))
         Assert.Equal(0.0, nc.GetProgrammedFeed(3))
         Assert.Equal(0.0, nc.GetActualSpeed(3))
