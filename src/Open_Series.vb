@@ -143,7 +143,7 @@ Public Class Open_Series
         rReadBool.Index = szVar.nAddress
         pprReadBool = OsaiServer.ReadVarWord(rReadBool)
         If pprReadBool.retval > 0 Then
-            nBoolValue(0) = pprReadBool.Value(0)
+            nBoolValue(0) = UShortToShort(pprReadBool.Value(0))
             ' Tests bit nBit of the single word read with code 21. For example, a word of 5 with
             ' nBit 2 gives 5 And 4 = 4, so the result is 1. The caller gets 1 or 0 rather than the
             ' raw word, or ERRORVALUE if the read fails.

@@ -37,6 +37,7 @@ Public Class OpenSeriesTests
         Dim nc = Opened()
         Assert.True(nc.WriteShortVar(Var(10), -2))
         Assert.Equal(-2S, nc.ReadShortVar(Var(10)))
+        Assert.Equal(1S, nc.ReadBoolVar(Var(10, 1)))
         Assert.True(nc.WriteBoolVar(Var(11, 4), 1))
         Assert.Equal(1S, nc.ReadBoolVar(Var(11, 4)))
         Assert.Equal(16S, nc.ReadShortVar(Var(11)))
